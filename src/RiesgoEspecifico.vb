@@ -1060,6 +1060,46 @@ Public Class ProcesosEIACObjetos
     End Property
 End Class
 
+<System.SerializableAttribute(),
+ System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.6.81.0"),
+ System.Diagnostics.DebuggerStepThroughAttribute(),
+ System.ComponentModel.DesignerCategoryAttribute("code"),
+ System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=True, [Namespace]:="http://www.tirea.es/EIAC/ProcesosEIAC"),
+ System.Xml.Serialization.XmlRootAttribute([Namespace]:="http://www.tirea.es/EIAC/ProcesosEIAC", IsNullable:=False)>
+Public Class ProcesosEIAC
+
+    Private loteField As tipo_lote
+    Private procesoField As tipo_proceso
+    Private objetosField As ProcesosEIACObjetos
+
+    Public Property Lote() As tipo_lote
+        Get
+            Return Me.loteField
+        End Get
+        Set(value As tipo_lote)
+            Me.loteField = value
+        End Set
+    End Property
+
+    Public Property Proceso() As tipo_proceso
+        Get
+            Return Me.procesoField
+        End Get
+        Set(value As tipo_proceso)
+            Me.procesoField = value
+        End Set
+    End Property
+
+    Public Property Objetos() As ProcesosEIACObjetos
+        Get
+            Return Me.objetosField
+        End Get
+        Set(value As ProcesosEIACObjetos)
+            Me.objetosField = value
+        End Set
+    End Property
+End Class
+
 ''' <summary>
 ''' Member names must match the three element names on Items exactly, because each member
 ''' selects the element of the same name. IncludeInSchema:=False keeps this enum out of any
@@ -1271,3 +1311,22 @@ Public Enum claves_clasepoliza
     NP
     SU
 End Enum
+
+<System.SerializableAttribute(),
+ System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.6.81.0"),
+ System.Diagnostics.DebuggerStepThroughAttribute(),
+ System.ComponentModel.DesignerCategoryAttribute("code"),
+ System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=True, [Namespace]:="http://www.tirea.es/EIAC/ProcesosEIAC")>
+Public Class n_tipo_figuraFigura
+
+    Private claseFiguraField As claves_figura
+
+    Public Property ClaseFigura() As claves_figura
+        Get
+            Return Me.claseFiguraField
+        End Get
+        Set(value As claves_figura)
+            Me.claseFiguraField = value
+        End Set
+    End Property
+End Class

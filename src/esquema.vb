@@ -1428,3 +1428,273 @@ Public Class n_tipo_suplementopolizaSuplemento
         End Set
     End Property
 End Class
+
+<System.SerializableAttribute(),
+ System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.6.81.0"),
+ System.Diagnostics.DebuggerStepThroughAttribute(),
+ System.ComponentModel.DesignerCategoryAttribute("code"),
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://www.tirea.es/EIAC/ProcesosEIAC")>
+Public Class tipo_datospoliza
+    Inherits Object
+
+    Private ramoField As claves_ramo
+
+    Public Property Ramo() As claves_ramo
+        Get
+            Return Me.ramoField
+        End Get
+        Set(ByVal value As claves_ramo)
+            Me.ramoField = value
+        End Set
+    End Property
+End Class
+
+<System.SerializableAttribute(),
+ System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.6.81.0"),
+ System.Diagnostics.DebuggerStepThroughAttribute(),
+ System.ComponentModel.DesignerCategoryAttribute("code"),
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://www.tirea.es/EIAC/ProcesosEIAC")>
+Public Class tipo_fechas
+    Inherits Object
+End Class
+
+<System.SerializableAttribute(),
+ System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.6.81.0"),
+ System.Diagnostics.DebuggerStepThroughAttribute(),
+ System.ComponentModel.DesignerCategoryAttribute("code"),
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://www.tirea.es/EIAC/ProcesosEIAC")>
+Public Class tipo_importespoliza
+    Inherits Object
+End Class
+
+<System.SerializableAttribute(),
+ System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.6.81.0"),
+ System.Diagnostics.DebuggerStepThroughAttribute(),
+ System.ComponentModel.DesignerCategoryAttribute("code"),
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://www.tirea.es/EIAC/ProcesosEIAC")>
+Public Class tipo_regularizacion
+    Inherits Object
+
+    Private claseRegularizacionField As claves_claseregularizacion
+
+    Public Property ClaseRegularizacion() As claves_claseregularizacion
+        Get
+            Return Me.claseRegularizacionField
+        End Get
+        Set(ByVal value As claves_claseregularizacion)
+            Me.claseRegularizacionField = value
+        End Set
+    End Property
+End Class
+
+<System.SerializableAttribute(),
+ System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.6.81.0"),
+ System.Diagnostics.DebuggerStepThroughAttribute(),
+ System.ComponentModel.DesignerCategoryAttribute("code"),
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://www.tirea.es/EIAC/ProcesosEIAC")>
+Public Class tipo_vehiculo
+    Inherits Object
+
+    Private claseVehiculoField As claves_clasevehiculo
+
+    Private categoriaVehiculoField As claves_categoriavehiculo
+
+    Private combustibleField As claves_combustible
+
+    Private usoVehiculoField As claves_usovehiculo
+
+    Public Property ClaseVehiculo() As claves_clasevehiculo
+        Get
+            Return Me.claseVehiculoField
+        End Get
+        Set(ByVal value As claves_clasevehiculo)
+            Me.claseVehiculoField = value
+        End Set
+    End Property
+
+    Public Property CategoriaVehiculo() As claves_categoriavehiculo
+        Get
+            Return Me.categoriaVehiculoField
+        End Get
+        Set(ByVal value As claves_categoriavehiculo)
+            Me.categoriaVehiculoField = value
+        End Set
+    End Property
+
+    Public Property Combustible() As claves_combustible
+        Get
+            Return Me.combustibleField
+        End Get
+        Set(ByVal value As claves_combustible)
+            Me.combustibleField = value
+        End Set
+    End Property
+
+    Public Property UsoVehiculo() As claves_usovehiculo
+        Get
+            Return Me.usoVehiculoField
+        End Get
+        Set(ByVal value As claves_usovehiculo)
+            Me.usoVehiculoField = value
+        End Set
+    End Property
+End Class
+
+<System.SerializableAttribute(),
+ System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.6.81.0"),
+ System.Diagnostics.DebuggerStepThroughAttribute(),
+ System.ComponentModel.DesignerCategoryAttribute("code"),
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://www.tirea.es/EIAC/ProcesosEIAC")>
+Public Class tipo_viaje
+    Inherits Object
+End Class
+
+<System.SerializableAttribute(),
+ System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.6.81.0"),
+ System.Diagnostics.DebuggerStepThroughAttribute(),
+ System.ComponentModel.DesignerCategoryAttribute("code"),
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://www.tirea.es/EIAC/ProcesosEIAC")>
+Public Class tipo_riesgovida
+    Inherits Object
+
+    Private claseSeguroField As claves_claseseguro
+
+    Public Property ClaseSeguro() As claves_claseseguro
+        Get
+            Return Me.claseSeguroField
+        End Get
+        Set(ByVal value As claves_claseseguro)
+            Me.claseSeguroField = value
+        End Set
+    End Property
+End Class
+
+<System.SerializableAttribute(),
+ System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.6.81.0"),
+ System.Diagnostics.DebuggerStepThroughAttribute(),
+ System.ComponentModel.DesignerCategoryAttribute("code"),
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://www.tirea.es/EIAC/ProcesosEIAC")>
+Public Class tipo_riesgotransportes
+    Inherits Object
+
+    Private medioTransporteField As claves_mediotransporte
+
+    Public Property MedioTransporte() As claves_mediotransporte
+        Get
+            Return Me.medioTransporteField
+        End Get
+        Set(ByVal value As claves_mediotransporte)
+            Me.medioTransporteField = value
+        End Set
+    End Property
+End Class
+
+<System.SerializableAttribute(),
+ System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.6.81.0"),
+ System.Diagnostics.DebuggerStepThroughAttribute(),
+ System.ComponentModel.DesignerCategoryAttribute("code"),
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://www.tirea.es/EIAC/ProcesosEIAC")>
+Public Class tipo_riesgoconstruccion
+    Inherits Object
+
+    Private claseObraField As claves_obra
+
+    Public Property ClaseObra() As claves_obra
+        Get
+            Return Me.claseObraField
+        End Get
+        Set(ByVal value As claves_obra)
+            Me.claseObraField = value
+        End Set
+    End Property
+End Class
+
+<System.SerializableAttribute(),
+ System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.6.81.0"),
+ System.Diagnostics.DebuggerStepThroughAttribute(),
+ System.ComponentModel.DesignerCategoryAttribute("code"),
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://www.tirea.es/EIAC/ProcesosEIAC")>
+Public Class tipo_riesgosalud
+    Inherits Object
+End Class
+
+<System.SerializableAttribute(),
+ System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.6.81.0"),
+ System.Diagnostics.DebuggerStepThroughAttribute(),
+ System.ComponentModel.DesignerCategoryAttribute("code"),
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://www.tirea.es/EIAC/ProcesosEIAC")>
+Public Class tipo_riesgoperdidasdiversas
+    Inherits Object
+End Class
+
+<System.SerializableAttribute(),
+ System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.6.81.0"),
+ System.Diagnostics.DebuggerStepThroughAttribute(),
+ System.ComponentModel.DesignerCategoryAttribute("code"),
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://www.tirea.es/EIAC/ProcesosEIAC")>
+Public Class tipo_riesgoincendios
+    Inherits Object
+End Class
+
+<System.SerializableAttribute(),
+ System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.6.81.0"),
+ System.Diagnostics.DebuggerStepThroughAttribute(),
+ System.ComponentModel.DesignerCategoryAttribute("code"),
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://www.tirea.es/EIAC/ProcesosEIAC")>
+Public Class tipo_riesgodefensajuridica
+    Inherits Object
+End Class
+
+<System.SerializableAttribute(),
+ System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.6.81.0"),
+ System.Diagnostics.DebuggerStepThroughAttribute(),
+ System.ComponentModel.DesignerCategoryAttribute("code"),
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://www.tirea.es/EIAC/ProcesosEIAC")>
+Public Class tipo_riesgodecesos
+    Inherits Object
+End Class
+
+<System.SerializableAttribute(),
+ System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.6.81.0"),
+ System.Diagnostics.DebuggerStepThroughAttribute(),
+ System.ComponentModel.DesignerCategoryAttribute("code"),
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://www.tirea.es/EIAC/ProcesosEIAC")>
+Public Class tipo_riesgocredito
+    Inherits Object
+End Class
+
+<System.SerializableAttribute(),
+ System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.6.81.0"),
+ System.Diagnostics.DebuggerStepThroughAttribute(),
+ System.ComponentModel.DesignerCategoryAttribute("code"),
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://www.tirea.es/EIAC/ProcesosEIAC")>
+Public Class tipo_riesgocaucion
+    Inherits Object
+End Class
+
+<System.SerializableAttribute(),
+ System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.6.81.0"),
+ System.Diagnostics.DebuggerStepThroughAttribute(),
+ System.ComponentModel.DesignerCategoryAttribute("code"),
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://www.tirea.es/EIAC/ProcesosEIAC")>
+Public Class tipo_riesgoRC
+    Inherits Object
+End Class
+
+<System.SerializableAttribute(),
+ System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.6.81.0"),
+ System.Diagnostics.DebuggerStepThroughAttribute(),
+ System.ComponentModel.DesignerCategoryAttribute("code"),
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://www.tirea.es/EIAC/ProcesosEIAC")>
+Public Class tipo_otrosriesgos
+    Inherits Object
+End Class
+
+<System.SerializableAttribute(),
+ System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.6.81.0"),
+ System.Diagnostics.DebuggerStepThroughAttribute(),
+ System.ComponentModel.DesignerCategoryAttribute("code"),
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://www.tirea.es/EIAC/ProcesosEIAC")>
+Public Class tipo_otrosdanos
+    Inherits Object
+End Class

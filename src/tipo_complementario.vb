@@ -1610,3 +1610,183 @@ Public Class tipo_datossiniestro
         End Set
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.6.81.0"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://www.tirea.es/EIAC/ProcesosEIAC")>  _
+Public Class tipo_moneda
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.6.81.0"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://www.tirea.es/EIAC/ProcesosEIAC")>  _
+Public Class n_tipo_cargoCargo
+    
+    Private claseCargoField As claves_cargo
+    
+    Public Property ClaseCargo() As claves_cargo
+        Get
+            Return Me.claseCargoField
+        End Get
+        Set
+            Me.claseCargoField = Value
+        End Set
+    End Property
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.6.81.0"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://www.tirea.es/EIAC/ProcesosEIAC")>  _
+Public Class n_tipo_situacionsiniestroSituacion
+    
+    Private situacionSiniestroField As claves_situacionsiniestro
+    
+    Public Property SituacionSiniestro() As claves_situacionsiniestro
+        Get
+            Return Me.situacionSiniestroField
+        End Get
+        Set
+            Me.situacionSiniestroField = Value
+        End Set
+    End Property
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.6.81.0"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://www.tirea.es/EIAC/ProcesosEIAC")>  _
+Public Class n_tipo_accionsiniestroAccion
+    
+    Private claseAccionField As claves_accionsiniestro
+    
+    Public Property ClaseAccion() As claves_accionsiniestro
+        Get
+            Return Me.claseAccionField
+        End Get
+        Set
+            Me.claseAccionField = Value
+        End Set
+    End Property
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.6.81.0"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://www.tirea.es/EIAC/ProcesosEIAC")>  _
+Public Class n_tipo_convenioConvenio
+    
+    Private claseConvenioField As claves_convenio
+    
+    Public Property ClaseConvenio() As claves_convenio
+        Get
+            Return Me.claseConvenioField
+        End Get
+        Set
+            Me.claseConvenioField = Value
+        End Set
+    End Property
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.6.81.0"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://www.tirea.es/EIAC/ProcesosEIAC")>  _
+Public Class n_tipo_danosiniestroDanoSiniestro
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.6.81.0"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://www.tirea.es/EIAC/ProcesosEIAC")>  _
+Public Class n_tipo_pagosiniestroPagoSiniestro
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.6.81.0"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://www.tirea.es/EIAC/ProcesosEIAC")>  _
+Public Class tipo_datosrecibo
+    
+    Private situacionReciboField As claves_situacionrecibo
+    
+    Private datosImportesField As tipo_importesrecibo
+    
+    Private movimientosReciboField() As n_tipo_movimientoreciboMovimiento
+    
+    Public Property SituacionRecibo() As claves_situacionrecibo
+        Get
+            Return Me.situacionReciboField
+        End Get
+        Set
+            Me.situacionReciboField = Value
+        End Set
+    End Property
+    
+    Public Property DatosImportes() As tipo_importesrecibo
+        Get
+            Return Me.datosImportesField
+        End Get
+        Set
+            Me.datosImportesField = Value
+        End Set
+    End Property
+    
+    <System.Xml.Serialization.XmlArrayItemAttribute("Movimiento", IsNullable:=false)>  _
+    Public Property MovimientosRecibo() As n_tipo_movimientoreciboMovimiento()
+        Get
+            Return Me.movimientosReciboField
+        End Get
+        Set
+            Me.movimientosReciboField = Value
+        End Set
+    End Property
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.6.81.0"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://www.tirea.es/EIAC/ProcesosEIAC")>  _
+Public Class tipo_recibo
+    
+    Private datosReciboField As tipo_datosrecibo
+    
+    Public Property DatosRecibo() As tipo_datosrecibo
+        Get
+            Return Me.datosReciboField
+        End Get
+        Set
+            Me.datosReciboField = Value
+        End Set
+    End Property
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.6.81.0"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://www.tirea.es/EIAC/ProcesosEIAC")>  _
+Public Class tipo_liquidacion
+    
+    Private estadoLiquidacionField As claves_estadoliquidacion
+    
+    Public Property EstadoLiquidacion() As claves_estadoliquidacion
+        Get
+            Return Me.estadoLiquidacionField
+        End Get
+        Set
+            Me.estadoLiquidacionField = Value
+        End Set
+    End Property
+End Class
