@@ -958,9 +958,9 @@ Public Class tipo_anulacionpoliza
 End Class
 
 ''' <summary>
-''' The policy record. Reference-type members left null are omitted from the XML. The five enum
-''' members SituacionPoliza, ClasePoliza, DuracionPoliza, FraccionPago and their kind have no
-''' Specified flag and are always written.
+''' The policy record. Reference-type members left null are omitted from the XML. The four enum
+''' members SituacionPoliza, ClasePoliza, DuracionPoliza and FraccionPago have no Specified flag
+''' and are always written.
 ''' </summary>
 <System.SerializableAttribute(),
  System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.6.81.0"),
